@@ -1,5 +1,8 @@
 Public Class frmPlayerEditor
 
+    ' The player this form was opened with; Nothing for a new player
+    Private ReadOnly openedPlayer As frmTeamEditor.Player
+
     Private Sub frmPlayerEditor_Load(sender As Object, e As EventArgs) Handles Me.Load
 
     End Sub
@@ -10,6 +13,7 @@ Public Class frmPlayerEditor
     Public Sub New(player As frmTeamEditor.Player)
         ' Initialize the form components
         InitializeComponent()
+        openedPlayer = player
 
         ' Check if the player is not null before accessing its properties
         If player IsNot Nothing Then
@@ -58,12 +62,12 @@ Public Class frmPlayerEditor
         Dim result As DialogResult = MessageBox.Show("Are you sure you want to delete the selected player?", "Delete Player", MessageBoxButtons.YesNo, MessageBoxIcon.Warning)
         If result = DialogResult.Yes Then
 
-            ' The index comes from the team list's current selection, not from the player this
-            ' form was opened with.
+            ' The player this form was opened with is the one selected in the team list; a new
+            ' player is not in the team yet, so there is none to remove.
             Dim selectedPlayerIndex As Integer = frmTeamEditor.lstPlayers.SelectedIndex
 
             ' Remove the player from the team's list
-            frmTeamEditor.RemovePlayerByIndex(selectedPlayerIndex)
+            If openedPlayer IsNot Nothing Then frmTeamEditor.RemovePlayerByIndex(selectedPlayerIndex)
 
             ' DialogResult is not set here, so a modal caller gets Cancel rather than OK after a
             ' delete.

@@ -141,4 +141,17 @@ Public Class TeamEditorTests
         ' The team itself no longer holds the player: the first one now is Jones
         Assert.Equal("Jones", EditorFieldsOf(0)(0))
     End Sub
+
+    <Fact>
+    Public Sub DeleteOnANewPlayerKeepsTheSelectedPlayer()
+        AddPlayer("Smith")
+        team.lstPlayers.SelectedIndex = 0
+        WhenShown(Of frmPlayerEditor)(
+            Sub(editor)
+                AnswerMessage(DialogResult.Yes)
+                editor.btnDeletePlayer.PerformClick()
+            End Sub)
+        team.btnAddPlayer.PerformClick()
+        Assert.Equal({"Smith"}, ListedNames())
+    End Sub
 End Class
